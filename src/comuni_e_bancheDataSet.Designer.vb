@@ -758,3 +758,104 @@ Public Class comuni_e_bancheDataSet
         End Property
     End Class
 End Class
+
+Namespace comuni_e_bancheDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ComuniTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private ReadOnly Adapter As Global.System.Data.Odbc.OdbcDataAdapter = New Global.System.Data.Odbc.OdbcDataAdapter()
+        
+        Private _commandCollection() As Global.System.Data.Odbc.OdbcCommand
+        
+        Public Property ClearBeforeFill As Boolean = true
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property CommandCollection() As Global.System.Data.Odbc.OdbcCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.Ricerca.My.MySettings.Default.comuni_e_bancheConnectionString)
+            Dim selectComuni As String = "SELECT Cap, Comune, Capoluogo, Provincia, Prefisso, Fiscale, Catastale FROM Comuni"
+            Me._commandCollection = New Global.System.Data.Odbc.OdbcCommand() { _
+                New Global.System.Data.Odbc.OdbcCommand(selectComuni, connection), _
+                New Global.System.Data.Odbc.OdbcCommand(selectComuni & " WHERE (Comune LIKE ? || '%')", connection), _
+                New Global.System.Data.Odbc.OdbcCommand(selectComuni & " WHERE (Comune = ?)", connection)}
+            Me._commandCollection(1).Parameters.Add("Comune", Global.System.Data.Odbc.OdbcType.VarChar, 60)
+            Me._commandCollection(2).Parameters.Add("Comune", Global.System.Data.Odbc.OdbcType.VarChar, 60)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function FillByCommand(ByVal index As Integer, ByVal dataTable As comuni_e_bancheDataSet.ComuniDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(index)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As comuni_e_bancheDataSet.ComuniDataTable) As Integer
+            Return Me.FillByCommand(0, dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Ricerca_comune_con_Like(ByVal dataTable As comuni_e_bancheDataSet.ComuniDataTable, ByVal Comune As String) As Integer
+            Me.CommandCollection(1).Parameters(0).Value = Comune
+            Return Me.FillByCommand(1, dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Ricerca_senza_like(ByVal dataTable As comuni_e_bancheDataSet.ComuniDataTable, ByVal Comune As String) As Integer
+            Me.CommandCollection(2).Parameters(0).Value = Comune
+            Return Me.FillByCommand(2, dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As comuni_e_bancheDataSet.ComuniDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder As UpdateOrderOption
+        
+        Public Property ComuniTableAdapter As ComuniTableAdapter
+        
+        Public Property BackupDataSetBeforeUpdate As Boolean
+        
+        '''<summary>
+        '''Update all changes to the dataset.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function UpdateAll(ByVal dataSet As comuni_e_bancheDataSet) As Integer
+            Return Me.ComuniTableAdapter.Update(dataSet.Comuni)
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace
